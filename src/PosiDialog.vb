@@ -1,7 +1,7 @@
 Public Class PosiDialog
     ''' <summary>
-    ''' Set True when a check fails, so FormClosing cancels the close and the dialog stays open for
-    ''' correction.
+    ''' Set True when a check fails, so FormClosing cancels the close that follows and the dialog
+    ''' stays open for correction; FormClosing clears it again, so a later close is not cancelled.
     ''' </summary>
     Public Flg As Boolean
 
@@ -99,7 +99,13 @@ Public Class PosiDialog
         End If
 
         ' Margin is lots times the main window's TextBox4 value, e.g. 3 × 40000 = 120000.
-        D = CInt(TextBox2.Text) * CInt(MainForm.TextBox4.Text)
+        Try
+            D = CInt(TextBox2.Text) * CInt(MainForm.TextBox4.Text)
+        Catch ex As Exception
+            MessageBox.Show("ロット数と1ロット証拠金を正しく入力してください！", "警告", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+            TextBox2.Focus()
+            Exit Sub
+        End Try
         TextBox3.Text = D
         Exit Sub
 
@@ -120,5 +126,6 @@ Public Class PosiDialog
 
     Private Sub PosiDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = Me.Flg
+        Me.Flg = False
     End Sub
 End Class

@@ -34,7 +34,7 @@ Public Class CheckTests
         Using Main = Open()
             Main.TextBox4.Text = "40000"
             Dim Margin As String = Nothing
-            Assert.Equal({"警告"}, Click(Main.Button1,
+            Assert.Equal({"警告", "警告"}, Click(Main.Button1,
                                          Sub(D)
                                              D.TextBox2.Text = "3"
                                              D.Button1.PerformClick()
@@ -42,6 +42,10 @@ Public Class CheckTests
                                          End Sub,
                                          Sub(D)
                                              D.TextBox2.Text = ""
+                                             D.Button1.PerformClick()
+                                         End Sub,
+                                         Sub(D)
+                                             D.TextBox2.Text = "x"
                                              D.Button1.PerformClick()
                                          End Sub,
                                          Cancel))
