@@ -91,7 +91,6 @@ Public Class PosiDialog
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim D As Integer
         If TextBox2.Text = "" Then
             MessageBox.Show("ロット数を正しく入力してください！", "警告", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
             TextBox2.Focus()
@@ -100,14 +99,11 @@ Public Class PosiDialog
 
         ' Margin is lots times the main window's TextBox4 value, e.g. 3 × 40000 = 120000.
         Try
-            D = CInt(TextBox2.Text) * CInt(MainForm.TextBox4.Text)
+            TextBox3.Text = CInt(TextBox2.Text) * CInt(MainForm.TextBox4.Text)
         Catch ex As Exception
             MessageBox.Show("ロット数と1ロット証拠金を正しく入力してください！", "警告", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
             TextBox2.Focus()
-            Exit Sub
         End Try
-        TextBox3.Text = D
-        Exit Sub
 
     End Sub
 
