@@ -35,20 +35,20 @@ Public Class CheckTests
             Main.TextBox4.Text = "40000"
             Dim Margin As String = Nothing
             Assert.Equal({"警告", "警告"}, Click(Main.Button1,
-                                         Sub(D)
-                                             D.TextBox2.Text = "3"
-                                             D.Button1.PerformClick()
-                                             Margin = D.TextBox3.Text
-                                         End Sub,
-                                         Sub(D)
-                                             D.TextBox2.Text = ""
-                                             D.Button1.PerformClick()
-                                         End Sub,
-                                         Sub(D)
-                                             D.TextBox2.Text = "x"
-                                             D.Button1.PerformClick()
-                                         End Sub,
-                                         Cancel))
+                                                 Sub(D)
+                                                     D.TextBox2.Text = "3"
+                                                     D.Button1.PerformClick()
+                                                     Margin = D.TextBox3.Text
+                                                 End Sub,
+                                                 Sub(D)
+                                                     D.TextBox2.Text = ""
+                                                     D.Button1.PerformClick()
+                                                 End Sub,
+                                                 Sub(D)
+                                                     D.TextBox2.Text = "x"
+                                                     D.Button1.PerformClick()
+                                                 End Sub,
+                                                 Cancel))
             Assert.Equal("120000", Margin)
 
             Main.TextBox4.Text = ""
